@@ -283,6 +283,7 @@ Public Class Form1
         Dim Lres As Integer
         Dim ArChis As Integer, YN As Double
         Dim m3, m2, m1, m0 As Double
+        Dim Lbyl, Lznak, Lpred As Integer
 
         Tablo.Text = "Думаю..."
 
@@ -309,10 +310,11 @@ le:
 
             Case False
 
-                ' Each letter's value is added in turn with no subtraction; Option Compare Text
-                ' makes lowercase letters match too.
+                ' Each letter's value is added in turn, and a letter worth less than the next one
+                ' is taken back twice; Option Compare Text makes lowercase letters match too.
                 Lres = 0
                 For YN = 1 To (Len(chislo1))
+                    Lbyl = Lres
                     Select Case Mid(chislo1, YN, 1)
                         Case "M"
                             Lres = Lres + 1000
@@ -329,6 +331,12 @@ le:
                         Case "I"
                             Lres = Lres + 1
                     End Select
+                    ' IV gives 1 + 5 - 2 * 1 = 4.
+                    Lznak = Lres - Lbyl
+                    If Lznak > Lpred Then
+                        Lres = Lres - 2 * Lpred
+                    End If
+                    Lpred = Lznak
                 Next
                 ' Str puts a leading space before a positive number.
                 chislo2 = Str(Lres)

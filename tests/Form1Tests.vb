@@ -121,6 +121,18 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Roman_block_turns_roman_into_arabic()
+        Using f = Opened("MCMXCIV", 10, 2, 0)
+            f.Rim_check.Checked = True
+            f.RadioButton2.Checked = True
+            Assert.Equal("Введите римское число: (знаки: MDCLXVI)", f.vvod1.Text)
+            f.TextBox1.Text = "MCMXCIV"
+            f.Button1.PerformClick()
+            Assert.Equal(" 1994", f.TextBox3.Text)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(GetType(Form2))>
     <InlineData(GetType(Form3))>
