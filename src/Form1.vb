@@ -237,6 +237,7 @@ Public Class Form1
         Exit Sub
 1:
         Tablo.Text = "Переполнение: в десятичном эквиваленте число больше 10^28!"
+        proverka.Enabled = False
     End Sub
 
     ''' <summary>
@@ -484,7 +485,7 @@ mz:
 
                 sysvybor1.Enabled = True
                 sysvybor2.Enabled = True
-                proverka.Enabled = True
+                proverka.Enabled = sysvybor2.Value <= 36
                 tochnost.Enabled = True
                 vvod1.Text = "Введите число:"
                 vvod2.Text = "Получившееся число:"
@@ -540,6 +541,15 @@ mz:
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
         Dim Form4 As New Form4()
         Form4.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Converting back swaps the bases, and sysvybor1 only accepts 2 to 36.
+    ''' </summary>
+    Private Sub sysvybor2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sysvybor2.ValueChanged
+        If sysvybor2.Value > 36 Then
+            proverka.Enabled = False
+        End If
     End Sub
 
     ''' <summary>

@@ -54,6 +54,7 @@ Public Class Form1Tests
             f.Button1.PerformClick()
             Assert.Equal("Переполнение: в десятичном эквиваленте число больше 10^28!", f.Tablo.Text)
             Assert.Equal("", f.TextBox3.Text)
+            Assert.False(f.proverka.Enabled)
         End Using
     End Sub
 
@@ -83,6 +84,9 @@ Public Class Form1Tests
             Assert.Equal(2D, f.sysvybor1.Value)
             Assert.Equal(16D, f.sysvybor2.Value)
             Assert.Equal("1A.8", f.TextBox3.Text)
+
+            f.sysvybor2.Value = 40 ' the swap could not put 40 into sysvybor1
+            Assert.False(f.proverka.Enabled)
         End Using
     End Sub
 
@@ -116,7 +120,8 @@ Public Class Form1Tests
             Assert.Equal(message, f.Tablo.Text)
 
             f.Rim_check.Checked = False
-            Assert.True(f.sysvybor1.Enabled And f.sysvybor2.Enabled And f.proverka.Enabled And f.tochnost.Enabled And f.not_bukva.Enabled)
+            Assert.True(f.sysvybor1.Enabled And f.sysvybor2.Enabled And f.tochnost.Enabled And f.not_bukva.Enabled)
+            Assert.False(f.proverka.Enabled) ' the target base 40 cannot become the source
             Assert.Equal("Введите число:", f.vvod1.Text)
         End Using
     End Sub
@@ -130,6 +135,9 @@ Public Class Form1Tests
             f.TextBox1.Text = "MCMXCIV"
             f.Button1.PerformClick()
             Assert.Equal(" 1994", f.TextBox3.Text)
+
+            f.Rim_check.Checked = False
+            Assert.True(f.proverka.Enabled) ' the target base 2 can become the source
         End Using
     End Sub
 
