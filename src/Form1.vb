@@ -294,13 +294,9 @@ Public Class Form1
         chislo2 = ""
         If RadioButton1.Checked = True Then
             proverka_simvolov(chislo1, spisok_rim1)
-            GoTo mz
         Else
             proverka_simvolov(chislo1, spisok_rim2)
-            GoTo mz
         End If
-
-le:
 
         If priznak = 1 Then
             Tablo.Text = "Недопустимый символ в числе!"
@@ -434,9 +430,6 @@ le:
         Exit Sub
 lb1:
         Tablo.Text = "Переполнение: число слишком большое!"
-        Exit Sub
-mz:
-        GoTo le
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
