@@ -449,7 +449,7 @@ lb1:
         Dim a As Double
         a = sysvybor1.Value
         sysvybor1.Value = sysvybor2.Value
-        sysvybor2.Value = CInt(a)
+        sysvybor2.Value = a
         osnova()
     End Sub
 
