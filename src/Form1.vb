@@ -274,7 +274,7 @@ Public Class Form1
     ''' "9" in order. This must run before any conversion, which Form1_Load ensures.
     ''' </summary>
     Sub init()
-        spisok = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ." & ","
+        spisok = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ.,"
         spisok_rim1 = "0123456789"
         spisok_rim2 = "MDCLXVImdclxvi"
     End Sub
